@@ -1,9 +1,47 @@
 using System.Drawing;
+using System.Reflection;
+using System.Windows.Forms;
 
 namespace Sass
 {
 	public partial class frmReservation
 	{
+		// The slot buttons, one row for each of the tables 1 to 10: btn_T_00, btn_T_0 ... btn_T_32.
+		// InitializeComponent creates them and sets each field by its name.
+#pragma warning disable 0649
+		private Button btn_1_00, btn_1_0, btn_1_1, btn_1_2, btn_1_3, btn_1_4, btn_1_5, btn_1_6, btn_1_7, btn_1_8, btn_1_9, btn_1_10, btn_1_11, btn_1_12, btn_1_13, btn_1_14, btn_1_15, btn_1_16, btn_1_17, btn_1_18, btn_1_19, btn_1_20, btn_1_21, btn_1_22, btn_1_23, btn_1_24, btn_1_25, btn_1_26, btn_1_27, btn_1_28, btn_1_29, btn_1_30, btn_1_31, btn_1_32;
+		private Button btn_2_00, btn_2_0, btn_2_1, btn_2_2, btn_2_3, btn_2_4, btn_2_5, btn_2_6, btn_2_7, btn_2_8, btn_2_9, btn_2_10, btn_2_11, btn_2_12, btn_2_13, btn_2_14, btn_2_15, btn_2_16, btn_2_17, btn_2_18, btn_2_19, btn_2_20, btn_2_21, btn_2_22, btn_2_23, btn_2_24, btn_2_25, btn_2_26, btn_2_27, btn_2_28, btn_2_29, btn_2_30, btn_2_31, btn_2_32;
+		private Button btn_3_00, btn_3_0, btn_3_1, btn_3_2, btn_3_3, btn_3_4, btn_3_5, btn_3_6, btn_3_7, btn_3_8, btn_3_9, btn_3_10, btn_3_11, btn_3_12, btn_3_13, btn_3_14, btn_3_15, btn_3_16, btn_3_17, btn_3_18, btn_3_19, btn_3_20, btn_3_21, btn_3_22, btn_3_23, btn_3_24, btn_3_25, btn_3_26, btn_3_27, btn_3_28, btn_3_29, btn_3_30, btn_3_31, btn_3_32;
+		private Button btn_4_00, btn_4_0, btn_4_1, btn_4_2, btn_4_3, btn_4_4, btn_4_5, btn_4_6, btn_4_7, btn_4_8, btn_4_9, btn_4_10, btn_4_11, btn_4_12, btn_4_13, btn_4_14, btn_4_15, btn_4_16, btn_4_17, btn_4_18, btn_4_19, btn_4_20, btn_4_21, btn_4_22, btn_4_23, btn_4_24, btn_4_25, btn_4_26, btn_4_27, btn_4_28, btn_4_29, btn_4_30, btn_4_31, btn_4_32;
+		private Button btn_5_00, btn_5_0, btn_5_1, btn_5_2, btn_5_3, btn_5_4, btn_5_5, btn_5_6, btn_5_7, btn_5_8, btn_5_9, btn_5_10, btn_5_11, btn_5_12, btn_5_13, btn_5_14, btn_5_15, btn_5_16, btn_5_17, btn_5_18, btn_5_19, btn_5_20, btn_5_21, btn_5_22, btn_5_23, btn_5_24, btn_5_25, btn_5_26, btn_5_27, btn_5_28, btn_5_29, btn_5_30, btn_5_31, btn_5_32;
+		private Button btn_6_00, btn_6_0, btn_6_1, btn_6_2, btn_6_3, btn_6_4, btn_6_5, btn_6_6, btn_6_7, btn_6_8, btn_6_9, btn_6_10, btn_6_11, btn_6_12, btn_6_13, btn_6_14, btn_6_15, btn_6_16, btn_6_17, btn_6_18, btn_6_19, btn_6_20, btn_6_21, btn_6_22, btn_6_23, btn_6_24, btn_6_25, btn_6_26, btn_6_27, btn_6_28, btn_6_29, btn_6_30, btn_6_31, btn_6_32;
+		private Button btn_7_00, btn_7_0, btn_7_1, btn_7_2, btn_7_3, btn_7_4, btn_7_5, btn_7_6, btn_7_7, btn_7_8, btn_7_9, btn_7_10, btn_7_11, btn_7_12, btn_7_13, btn_7_14, btn_7_15, btn_7_16, btn_7_17, btn_7_18, btn_7_19, btn_7_20, btn_7_21, btn_7_22, btn_7_23, btn_7_24, btn_7_25, btn_7_26, btn_7_27, btn_7_28, btn_7_29, btn_7_30, btn_7_31, btn_7_32;
+		private Button btn_8_00, btn_8_0, btn_8_1, btn_8_2, btn_8_3, btn_8_4, btn_8_5, btn_8_6, btn_8_7, btn_8_8, btn_8_9, btn_8_10, btn_8_11, btn_8_12, btn_8_13, btn_8_14, btn_8_15, btn_8_16, btn_8_17, btn_8_18, btn_8_19, btn_8_20, btn_8_21, btn_8_22, btn_8_23, btn_8_24, btn_8_25, btn_8_26, btn_8_27, btn_8_28, btn_8_29, btn_8_30, btn_8_31, btn_8_32;
+		private Button btn_9_00, btn_9_0, btn_9_1, btn_9_2, btn_9_3, btn_9_4, btn_9_5, btn_9_6, btn_9_7, btn_9_8, btn_9_9, btn_9_10, btn_9_11, btn_9_12, btn_9_13, btn_9_14, btn_9_15, btn_9_16, btn_9_17, btn_9_18, btn_9_19, btn_9_20, btn_9_21, btn_9_22, btn_9_23, btn_9_24, btn_9_25, btn_9_26, btn_9_27, btn_9_28, btn_9_29, btn_9_30, btn_9_31, btn_9_32;
+		private Button btn_10_00, btn_10_0, btn_10_1, btn_10_2, btn_10_3, btn_10_4, btn_10_5, btn_10_6, btn_10_7, btn_10_8, btn_10_9, btn_10_10, btn_10_11, btn_10_12, btn_10_13, btn_10_14, btn_10_15, btn_10_16, btn_10_17, btn_10_18, btn_10_19, btn_10_20, btn_10_21, btn_10_22, btn_10_23, btn_10_24, btn_10_25, btn_10_26, btn_10_27, btn_10_28, btn_10_29, btn_10_30, btn_10_31, btn_10_32;
+#pragma warning restore 0649
+
+		private void InitializeComponent()
+		{
+			this.SuspendLayout();
+			for (int table = 1; table <= 10; table++)
+			{
+				for (int slot = -1; slot <= 32; slot++)
+				{
+					Button button = new Button();
+					button.Name = "btn_" + table + "_" + (slot < 0 ? "00" : slot.ToString());
+					button.Location = new Point(12 + (slot + 1) * 27, 12 + (table - 1) * 36);
+					button.Size = new Size(25, 32);
+					GetType().GetField(button.Name, BindingFlags.Instance | BindingFlags.NonPublic).SetValue(this, button);
+					this.Controls.Add(button);
+				}
+			}
+			this.ClientSize = new Size(22 + 34 * 27, 20 + 10 * 36);
+			this.Name = "frmReservation";
+			this.Text = "Reservations";
+			this.ResumeLayout(false);
+		}
+
 		public void clearAllButtons()
 		{
 			btn_1_00.BackColor = Color.FromArgb(64, 64, 64);

@@ -5,6 +5,12 @@ namespace Sass
 {
     public partial class frmReservation : System.Windows.Forms.Form
     {
+        public frmReservation()
+        {
+            InitializeComponent();
+            clearAllButtons();
+        }
+
         public static string getTableName(int tableID)
         {
             string Result;
