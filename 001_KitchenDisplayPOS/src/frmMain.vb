@@ -268,8 +268,10 @@ AskAgain:
                     Try
                         ' lastOrderID is set after Play inside the Try. If playing throws, it
                         ' stays unchanged and the next poll tries to beep again. Because it starts
-                        ' at 0, the first poll beeps whenever any order exists.
-                        My.Computer.Audio.Play("C:\RenveLix\beeper.wav", AudioPlayMode.Background)
+                        ' at 0, the first poll beeps whenever any order exists. Play waits for the
+                        ' sound, so that an error in playing it (under Mono raised on another thread
+                        ' in Background mode, which ends the program) reaches this Catch.
+                        My.Computer.Audio.Play("C:\RenveLix\beeper.wav", AudioPlayMode.WaitToComplete)
                         lastOrderID = allOrders(counter - 1).orderIDProperty
                     Catch ex As Exception
 
