@@ -7,10 +7,20 @@ Public Class StartAndExitTests
         Me.database = database
     End Sub
 
-    <Fact>
-    Public Sub WithoutTheMainSoftwareTheDisplaySaysSoAndEnds()
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "KitchenDisplayPOS.exe") & """") With {.UseShellExecute = False}
-        start.EnvironmentVariables("MONO_REGISTRY_PATH") = Path.Combine(Path.GetTempPath(), "kitchen-empty-" & Guid.NewGuid().ToString("N"))
+    <Theory>
+    <InlineData(Nothing)>
+    <InlineData("0")>
+    Public Sub WithoutTheMainSoftwareTheDisplaySaysSoAndEnds(marker As String)
+        Installed()
+        If marker Is Nothing Then
+            Registry.LocalMachine.DeleteSubKeyTree("Software\ElroDex")
+        Else
+            Using elroDex = Registry.LocalMachine.OpenSubKey("Software\ElroDex", True)
+                elroDex.SetValue("GO", marker)
+            End Using
+        End If
+        ' The program inherits the private registry.
+        Dim start As New ProcessStartInfo("mono", Chr(34) & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "KitchenDisplayPOS.exe") & Chr(34)) With {.UseShellExecute = False}
         Dim program = Process.Start(start)
         Try
             ' The message box is the window named after the program; Return presses its OK. Had the
