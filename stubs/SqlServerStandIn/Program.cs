@@ -66,6 +66,7 @@ static class SqlServerStandIn
 class TdsSession
 {
     const byte SqlBatch = 0x01, Rpc = 0x03, Reply = 0x04, Attention = 0x06, Login7 = 0x10, PreLogin = 0x12;
+    const byte Done = 0xFD, DoneProc = 0xFE, DoneInProc = 0xFF;
     const ushort DoneMore = 0x01, DoneError = 0x02, DoneCount = 0x10, DoneAttention = 0x20;
     const byte SelectCommand = 0xC1;
     const int PacketSize = 4096;
@@ -99,17 +100,17 @@ class TdsSession
                     case Login7: WriteLoginReply(message); break;
                     case SqlBatch: RunBatch(message); break;
                     case Rpc: RunRpc(message); break;
-                    case Attention: WriteDone(0xFD, DoneAttention, 0, 0); break;
-                    default: WriteError("TDS message type " + type + " is not supported"); WriteDone(0xFD, DoneError, 0, 0); break;
+                    case Attention: WriteDone(Done, DoneAttention, 0, 0); break;
+                    default: WriteError("TDS message type " + type + " is not supported"); WriteDone(Done, DoneError, 0, 0); break;
                 }
                 Send();
             }
         }
-        catch (Exception e) when (!(e is IOException || e is SocketException))
+        catch (IOException) { } // the client went away
+        catch (Exception e)
         {
             Console.Error.WriteLine(e);
         }
-        catch (Exception) { }
         finally
         {
             db.Dispose();
@@ -189,7 +190,7 @@ class TdsSession
         reply.WriteByte(0xAD);
         WriteUInt16(ack.Length);
         reply.Write(ack, 0, ack.Length);
-        WriteDone(0xFD, 0, 0, 0);
+        WriteDone(Done, 0, 0, 0);
     }
 
     void WriteEnvChange(byte type, byte[] newValue, byte[] oldValue)
@@ -207,8 +208,8 @@ class TdsSession
     {
         int headers = BitConverter.ToInt32(message, 0);
         string sql = Encoding.Unicode.GetString(message, headers, message.Length - headers);
-        bool failed = !RunStatements(sql, new List<SqliteParameter>(), 0xFD);
-        WriteDone(0xFD, failed ? DoneError : (ushort)0, 0, 0);
+        bool failed = !RunStatements(sql, new List<SqliteParameter>(), Done);
+        WriteDone(Done, failed ? DoneError : (ushort)0, 0, 0);
     }
 
     void RunRpc(byte[] message)
@@ -231,7 +232,7 @@ class TdsSession
         if (!executeSql)
         {
             WriteError("Only sp_executesql can be called");
-            WriteDone(0xFE, DoneError, 0, 0);
+            WriteDone(DoneProc, DoneError, 0, 0);
             return;
         }
         var values = new List<SqliteParameter>();
@@ -250,10 +251,10 @@ class TdsSession
             WriteError(e.Message);
             failed = true;
         }
-        if (!failed) failed = !RunStatements((string)values[0].Value, values.GetRange(2, Math.Max(0, values.Count - 2)), 0xFF);
+        if (!failed) failed = !RunStatements((string)values[0].Value, values.GetRange(2, Math.Max(0, values.Count - 2)), DoneInProc);
         reply.WriteByte(0x79);
         reply.Write(BitConverter.GetBytes(0), 0, 4);
-        WriteDone(0xFE, failed ? DoneError : (ushort)0, 0, 0);
+        WriteDone(DoneProc, failed ? DoneError : (ushort)0, 0, 0);
     }
 
     /// <summary>Reads one RPC parameter value: its TYPE_INFO, then the value itself.</summary>
