@@ -19,7 +19,8 @@ for tests in 001_KitchenDisplayPOS/tests/bin/Debug/net48/KitchenDisplayPOS.Tests
     mono "$runner" "$tests" -parallel none | tee "$output" || status=1
     summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$output" | tr -dc '0-9 ' || true)
     rm -f "$output"
-    if [ -z "$summary" ]; then status=1; continue; fi
+    # A runner that ended without its summary counts as one failure.
+    if [ -z "$summary" ]; then failed=$((failed + 1)); continue; fi
     read -r total errors failures skipped <<< "$summary"
     passed=$((passed + total - errors - failures - skipped))
     failed=$((failed + errors + failures))
