@@ -37,8 +37,7 @@ Public Class StandInDatabase
 
     ''' <summary>Runs SQL with the values as @p0, @p1 and so on.</summary>
     Friend Sub Run(sql As String, ParamArray values() As Object)
-        Using connection As New SqlConnection("Data Source=" & ServerIP & ";User ID=test;Password=test")
-            connection.Open()
+        Using connection = Connect()
             Using command As New SqlCommand(sql, connection)
                 For index = 0 To values.Length - 1
                     command.Parameters.AddWithValue("@p" & index, If(values(index), DBNull.Value))
@@ -59,8 +58,7 @@ Public Class StandInDatabase
     ''' <summary>The orders whose kitchen row is cleared, in order of their numbers.</summary>
     Friend Function ClearedOrders() As List(Of Integer)
         Dim cleared As New List(Of Integer)
-        Using connection As New SqlConnection("Data Source=" & ServerIP & ";User ID=test;Password=test")
-            connection.Open()
+        Using connection = Connect()
             Using reader = New SqlCommand("select orderID from kitchenDisplay where t_dateDeleted is not null order by orderID", connection).ExecuteReader()
                 While reader.Read()
                     cleared.Add(reader.GetInt32(0))
@@ -68,6 +66,12 @@ Public Class StandInDatabase
             End Using
         End Using
         Return cleared
+    End Function
+
+    Private Function Connect() As SqlConnection
+        Dim connection As New SqlConnection("Data Source=" & ServerIP & ";User ID=test;Password=test")
+        connection.Open()
+        Return connection
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
