@@ -100,6 +100,7 @@ Public Class frmOptions
                 Else
                     t_serverIP.Text = reg.GetValue("ServerIP")
                 End If
+                reg.Close()
 
             Catch ex As Exception
 
@@ -130,7 +131,7 @@ Public Class frmOptions
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim rt As RegistryKey
-        rt = Registry.LocalMachine.OpenSubKey("Software" & frmMain.programFiles & "\ElroDex\MonitorPOS", True)
+        rt = Registry.LocalMachine.CreateSubKey("Software" & frmMain.programFiles & "\ElroDex\MonitorPOS")
         Dim refresh As String = t_refresh.Text
         ' An empty or zero interval is saved as 5 seconds.
         If refresh = "" Or refresh = "0" Then refresh = "5"

@@ -1,9 +1,12 @@
 <Collection("Kitchen display")>
 Public Class SettingsTests
 
-    <Fact>
-    Public Sub FirstRunAsksForSettingsUntilTheyAreSaved()
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub FirstRunAsksForSettingsUntilTheyAreSaved(settingsKeyExists As Boolean)
         Installed()
+        If Not settingsKeyExists Then Registry.LocalMachine.DeleteSubKey("Software\ElroDex\MonitorPOS")
         Dim dialogs As New List(Of frmOptions)
         Dim firstRunDefaults As String = Nothing
         Dim answer As New Timer With {.Interval = 100}
