@@ -84,6 +84,7 @@ Public Class frmMain
             ' as not installed. A value of "0" also means not installed.
             registrykey = Registry.LocalMachine.OpenSubKey("Software" & programFiles & "\ElroDex", False)
             val = registrykey.GetValue("GO")
+            registrykey.Close()
             If val = "0" Then
                 isHere = 1
             End If
@@ -135,6 +136,7 @@ AskAgain:
             Common.Constants.kitchenOrCoffee = registrykey.GetValue("PrinterID")
             Common.Constants.timeToRefresh = registrykey.GetValue("Interval")
             Common.Constants.ComputerIP = registrykey.GetValue("ServerIP")
+            registrykey.Close()
 
         Catch ex As Exception
 
