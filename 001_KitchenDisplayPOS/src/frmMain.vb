@@ -265,7 +265,9 @@ AskAgain:
             If counter = allOrders.Count Then
 
                 'check if this is a new record
-                If lastOrderID <> allOrders(counter - 1).orderIDProperty Then
+                ' Only an order number above the last one beeped for is new, so clearing the
+                ' newest order, which leaves an older one last, does not beep.
+                If lastOrderID < allOrders(counter - 1).orderIDProperty Then
                     'play sound
                     Try
                         ' lastOrderID is set after Play inside the Try. If playing throws, it
