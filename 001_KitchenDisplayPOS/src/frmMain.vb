@@ -18,7 +18,7 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub frmMaintainClients_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         ' Only keypad 1 to 4 select boxes. Boxes 5 and 6 are reachable only by clicking. Return
         ' deletes and Backspace recalls.
@@ -50,7 +50,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub frmMaintainClients_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         Try
             ' Errors are ignored so the form always closes.

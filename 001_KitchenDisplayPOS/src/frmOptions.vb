@@ -10,7 +10,7 @@ Public Class frmOptions
         End If
     End Sub
 
-    Private Sub frmMaintainClients_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmOptions_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()
     End Sub
 
@@ -18,16 +18,16 @@ Public Class frmOptions
         loadSettings()
     End Sub
 
-    Private Sub t_networkPrinter_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_serverIP.GotFocus
+    Private Sub t_serverIP_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_serverIP.GotFocus
         t_serverIP.BackColor = Color.FromArgb(0, 173, 238)
         t_serverIP.SelectAll()
     End Sub
 
-    Private Sub t_networkPrinter_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_serverIP.LostFocus
+    Private Sub t_serverIP_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_serverIP.LostFocus
         t_serverIP.BackColor = Color.FromArgb(135, 135, 135)
     End Sub
 
-    Private Sub t_cashDrawer_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_refresh.GotFocus
+    Private Sub t_refresh_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_refresh.GotFocus
         t_refresh.BackColor = Color.FromArgb(0, 173, 238)
         t_refresh.SelectAll()
     End Sub
@@ -36,7 +36,7 @@ Public Class frmOptions
         Me.checkIfNumberIsInteger(sender, e)
     End Sub
 
-    Private Sub t_cashDrawer_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_refresh.LostFocus
+    Private Sub t_refresh_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_refresh.LostFocus
         t_refresh.BackColor = Color.FromArgb(135, 135, 135)
     End Sub
 
