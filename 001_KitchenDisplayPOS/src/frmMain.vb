@@ -64,18 +64,18 @@ Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim systemfolder As String = Environment.GetFolderPath(Environment.SpecialFolder.System)
-        Dim driveroom As String = Split(systemfolder, ":")(0)
+        Dim driveLetter As String = Split(systemfolder, ":")(0)
 
         ' On 64-bit Windows this folder exists, and the settings are then looked up under
         ' Wow6432Node.
-        If Directory.Exists(driveroom + ":\Program Files (x86)") Then
+        If Directory.Exists(driveLetter + ":\Program Files (x86)") Then
             programFiles = "\Wow6432Node"
         Else
             programFiles = ""
         End If
 
         'make sure the main software is installed
-        Dim isHere As Integer = 0
+        Dim notInstalled As Integer = 0
         Try
             Dim val As String = ""
             Dim registrykey As Microsoft.Win32.RegistryKey
@@ -86,14 +86,14 @@ Public Class frmMain
             val = registrykey.GetValue("GO")
             registrykey.Close()
             If val = "0" Then
-                isHere = 1
+                notInstalled = 1
             End If
 
         Catch ex As Exception
-            isHere = 1
+            notInstalled = 1
         End Try
 
-        If isHere = 1 Then
+        If notInstalled = 1 Then
             ' End stops the process at once, without running FormClosing.
             MsgBox("Please install Corvane first before you can start using this software!")
             End
@@ -150,7 +150,7 @@ AskAgain:
     Public Function isFirstTime() As Integer
 
         Dim val As String = ""
-        Dim isHere As Integer = 0
+        Dim firstTime As Integer = 0
         Dim registrykey As Microsoft.Win32.RegistryKey
 
         Try
@@ -158,14 +158,14 @@ AskAgain:
             val = registrykey.GetValue("PrinterID")
             registrykey.Close()
             If val = "" Then
-                isHere = 1
+                firstTime = 1
             End If
 
         Catch ex As Exception
-            isHere = 1
+            firstTime = 1
         End Try
 
-        Return isHere
+        Return firstTime
 
     End Function
 
