@@ -10,8 +10,8 @@ Public Class frmMain
     Public Shared programFiles As String = String.Empty
 
     Public Sub me_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
-        ' 27 is Escape, which closes the form and, through FormClosing, stops polling.
-        If Asc(e.KeyChar) = 27 Then
+        ' Escape closes the form and, through FormClosing, stops polling.
+        If Asc(e.KeyChar) = Keys.Escape Then
             'close this form
             e.Handled = True
             Me.Close()

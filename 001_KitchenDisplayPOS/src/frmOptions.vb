@@ -70,9 +70,8 @@ Public Class frmOptions
     End Sub
 
     Sub checkIfNumberIsInteger(ByRef sender As Object, ByRef e As System.Windows.Forms.KeyPressEventArgs)
-        Dim TB As TextBox = DirectCast(sender, TextBox)
         ' Only digits 0 to 9 get through; Backspace is allowed again below.
-        If (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
+        If (Asc(e.KeyChar) < Keys.D0 Or Asc(e.KeyChar) > Keys.D9) Then
             e.Handled = True
         End If
         If Asc(e.KeyChar) = Keys.Back Then
