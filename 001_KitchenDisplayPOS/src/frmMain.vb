@@ -253,7 +253,7 @@ AskAgain:
         '----------get items to display-----------
 
         Dim orderFunc As New DAO.Orders.orderDAOImpl
-        Dim allOrders As New List(Of DTO.Order.kitchenDisplayDTO)
+        Dim allOrders As List(Of DTO.Order.kitchenDisplayDTO)
 
         allOrders = orderFunc.getKitchenDisplay(Common.Constants.kitchenOrCoffee)
 
